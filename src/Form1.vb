@@ -1,0 +1,6 @@
+Namespace Cloud_C__
+
+    Public Class Form1
+
+    End Class
+End Namespace
